@@ -30,7 +30,7 @@ Public Class Form1
 
             ' These requests are outside any Try, so an unreachable or failing version or status
             ' file raises out of Load instead of showing a message.
-            Dim Request As HttpWebRequest = HttpWebRequest.Create("https://skins.example/automatic/Version.txt")
+            Dim Request As HttpWebRequest = HttpWebRequest.Create(My.Settings.SkinsUrl & "automatic/Version.txt")
             Dim GetResponse As HttpWebResponse = Request.GetResponse()
             Dim reader As StreamReader = New StreamReader(GetResponse.GetResponseStream())
             Dim updated_version As String = reader.ReadToEnd()
@@ -38,7 +38,7 @@ Public Class Form1
             ' designer. Editing that label changes what is compared.
             Dim our_version As String = version.Text
             'CHECK IF THE SERVICE IS AVAILABLE
-            Dim Request_K As HttpWebRequest = HttpWebRequest.Create("https://skins.example/automatic/Killswitch.txt")
+            Dim Request_K As HttpWebRequest = HttpWebRequest.Create(My.Settings.SkinsUrl & "automatic/Killswitch.txt")
             Dim GetResponse_K As HttpWebResponse = Request_K.GetResponse()
             Dim reader_K As StreamReader = New StreamReader(GetResponse_K.GetResponseStream())
             Dim killswitch As String = reader_K.ReadToEnd()
@@ -79,7 +79,7 @@ Public Class Form1
                         ' A fresh GUID is made on every launch and nothing shown stores it, so
                         ' each start is sent as a new "USR-" id. The reply text is not read. Any
                         ' failure here goes to the Catch below and closes the form.
-                        countClient.DownloadString(New Uri("https://skins.example/api/count.php?uid=USR-" & sGUID))
+                        countClient.DownloadString(New Uri(My.Settings.SkinsUrl & "api/count.php?uid=USR-" & sGUID))
 
                     Catch ex As Exception
 
@@ -125,7 +125,7 @@ Public Class Form1
 
         'Testing if internet connection is stable!
 
-        Dim WR As WebRequest = WebRequest.Create("https://www.google.de")
+        Dim WR As WebRequest = WebRequest.Create(My.Settings.ConnectionCheckUrl)
         Try
             Dim Response As WebResponse = WR.GetResponse
             ' Closing the response releases the connection. The body is never read.

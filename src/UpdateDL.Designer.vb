@@ -58,7 +58,7 @@ Partial Class UpdateDL
         Me.url.Name = "url"
         Me.url.Size = New System.Drawing.Size(100, 20)
         Me.url.TabIndex = 82
-        Me.url.Text = "https://app-site.example/direct/Theme%20Manager%20v2.zip"
+        Me.url.Text = Global.Theme_Manager.My.MySettings.Default.UpdateUrl
         Me.url.Visible = False
         '
         'ProgressBar1
