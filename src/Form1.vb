@@ -25,6 +25,7 @@ Public Class Form1
 
             MsgBox("You need an stable internet connection to use VB.NET Theme Manager.", MsgBoxStyle.Exclamation, "Warning: No Internet Connection")
             Me.Close()
+            Return
 
         Else
 
@@ -47,6 +48,7 @@ Public Class Form1
 
                 MsgBox("Huh? Sorry, but Theme Manager is currently not available due to an critical error." & vbCrLf & "Please try again later!", MsgBoxStyle.Exclamation, "Warning: Service unavailable")
                 Me.Close()
+                Return
 
             Else
 
@@ -85,6 +87,7 @@ Public Class Form1
 
                         MsgBox("An unexpected error occured." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Error: Unexpected error")
                         Me.Close()
+                        Return
 
                     End Try
 
