@@ -767,6 +767,7 @@ Public Class Form1
         ' three seconds pushes the hide back.
         Label23.Visible = True
         t_delay_copy.Interval = 3000
+        t_delay_copy.Stop()
         t_delay_copy.Start()
 
     End Sub
