@@ -8,8 +8,6 @@ Imports System.Windows.Forms
 Namespace FastColoredTextBoxNS
 
     Public Enum Language
-        Custom
-        CSharp
         VB
     End Enum
 
