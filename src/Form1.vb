@@ -29,20 +29,29 @@ Public Class Form1
 
         Else
 
-            ' These requests are outside any Try, so an unreachable or failing version or status
-            ' file raises out of Load instead of showing a message.
-            Dim Request As HttpWebRequest = HttpWebRequest.Create(My.Settings.SkinsUrl & "automatic/Version.txt")
-            Dim GetResponse As HttpWebResponse = Request.GetResponse()
-            Dim reader As StreamReader = New StreamReader(GetResponse.GetResponseStream())
-            Dim updated_version As String = reader.ReadToEnd()
-            ' The local version is whatever the About tab's version label shows, 2.0.2 in the
-            ' designer. Editing that label changes what is compared.
-            Dim our_version As String = version.Text
-            'CHECK IF THE SERVICE IS AVAILABLE
-            Dim Request_K As HttpWebRequest = HttpWebRequest.Create(My.Settings.SkinsUrl & "automatic/Killswitch.txt")
-            Dim GetResponse_K As HttpWebResponse = Request_K.GetResponse()
-            Dim reader_K As StreamReader = New StreamReader(GetResponse_K.GetResponseStream())
-            Dim killswitch As String = reader_K.ReadToEnd()
+            ' An unreachable or failing version or status file shows the unexpected error and
+            ' closes the form, as a failing count does.
+            Dim updated_version, our_version, killswitch As String
+            Try
+                Dim Request As HttpWebRequest = HttpWebRequest.Create(My.Settings.SkinsUrl & "automatic/Version.txt")
+                Dim GetResponse As HttpWebResponse = Request.GetResponse()
+                Dim reader As StreamReader = New StreamReader(GetResponse.GetResponseStream())
+                updated_version = reader.ReadToEnd()
+                reader.Close()
+                ' The local version is whatever the About tab's version label shows, 2.0.2 in the
+                ' designer. Editing that label changes what is compared.
+                our_version = version.Text
+                'CHECK IF THE SERVICE IS AVAILABLE
+                Dim Request_K As HttpWebRequest = HttpWebRequest.Create(My.Settings.SkinsUrl & "automatic/Killswitch.txt")
+                Dim GetResponse_K As HttpWebResponse = Request_K.GetResponse()
+                Dim reader_K As StreamReader = New StreamReader(GetResponse_K.GetResponseStream())
+                killswitch = reader_K.ReadToEnd()
+                reader_K.Close()
+            Catch ex As Exception
+                MsgBox("An unexpected error occured." & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "Error: Unexpected error")
+                Me.Close()
+                Return
+            End Try
 
             If killswitch.Contains("online") Then
 

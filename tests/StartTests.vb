@@ -38,14 +38,18 @@ Public Class StartTests
             End Sub)
     End Sub
 
-    <Fact>
-    Sub CounterFails_ShowsTheErrorAndCloses()
+    <Theory>
+    <InlineData("automatic/Version.txt", "404")>
+    <InlineData("count.txt", "500")>
+    Sub ServiceFileOrCounterFails_ShowsTheErrorAndCloses(failing As String, status As String)
+        ' A folder in the file's place: the server answers a service file with 404, the count with 500.
         Run(Sub(boxes)
                 Dim site As New Site
-                Directory.CreateDirectory(site.File("count.txt"))
+                File.Delete(site.File(failing))
+                Directory.CreateDirectory(site.File(failing))
                 Dim main As Form1 = StartedForm1()
                 Assert.Equal({"Error: Unexpected error"}, boxes.Captions)
-                Assert.Contains("500", boxes.Texts(0))
+                Assert.Contains(status, boxes.Texts(0))
                 Assert.True(main.IsDisposed)
             End Sub)
     End Sub
