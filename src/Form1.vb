@@ -61,10 +61,9 @@ Public Class Form1
 
             Else
 
-                ' The match is by substring, not equality. With the label at 2.0.2, a file reading
-                ' "2.0.2" plus a line break still counts as current, and so does any longer text
-                ' that contains 2.0.2.
-                If Not updated_version.Contains(our_version) Then
+                ' The file's version, less surrounding white space such as a line break, must equal
+                ' the label's: a longer one such as 2.0.20 is an update.
+                If updated_version.Trim() <> our_version Then
 
                     MsgBox("A new update for Theme Manager is available." & vbCrLf & "Press 'OK' to download it.", MsgBoxStyle.Information, "Information: Update available")
                     ' A 10 ms first interval hides the form almost at once after Load. The tick
