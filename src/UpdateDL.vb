@@ -9,6 +9,7 @@ Public Class UpdateDL
             downloader.DownloadFileAsync(New Uri(url.Text), path)
         Catch ex As Exception
             MsgBox("Unexpected Error occurred. Please open a ticket with the following error here: https://app-site.example/support" + vbNewLine + vbNewLine + vbNewLine + ex.Message, MsgBoxStyle.Critical, "Unexpected Error - Theme Manager")
+            Form1.Close()
         End Try
 
     End Sub
@@ -22,6 +23,7 @@ Public Class UpdateDL
         If e.Cancelled OrElse e.Error IsNot Nothing Then
             Dim message As String = If(e.Error IsNot Nothing, e.Error.Message, "The download was cancelled.")
             MsgBox("Unexpected Error occurred. Please open a ticket with the following error here: https://app-site.example/support" + vbNewLine + vbNewLine + vbNewLine + message, MsgBoxStyle.Critical, "Unexpected Error - Theme Manager")
+            Form1.Close()
             Return
         End If
         status.Text = "Ready To Start"

@@ -73,14 +73,15 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Sub FailedDownload_ShowsItsError()
+    Sub FailedDownload_ShowsItsError_AndCloses()
         Run(Sub(boxes)
                 Dim site As New Site
+                File.WriteAllText(site.File("automatic/Version.txt"), "2.0.3")
                 Settings("UpdateUrl") = Settings.SkinsUrl & "direct/missing.zip"
-                Forms.UpdateDL.Show()
-                Assert.True(PumpUntil(Function() boxes.Captions.Any()))
-                Assert.Equal({"Unexpected Error - Theme Manager"}, boxes.Captions)
-                Assert.Contains("404", boxes.Texts(0))
+                Dim main As Form1 = StartedForm1()
+                Assert.True(PumpUntil(Function() main.IsDisposed))
+                Assert.Equal({"Information: Update available", "Unexpected Error - Theme Manager"}, boxes.Captions)
+                Assert.Contains("404", boxes.Texts(1))
             End Sub)
     End Sub
 
