@@ -768,6 +768,8 @@ Public Class Form1
 
     Private Sub btn_copysource_Click(sender As Object, e As EventArgs) Handles btn_copysource.Click
 
+        ' Before the first theme is picked there is no source, and the clipboard takes no empty text.
+        If My.Settings.Theme = "" Then Return
         Thread.Sleep(500)
         My.Computer.Clipboard.SetText(My.Settings.Theme & "")
 

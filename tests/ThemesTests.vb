@@ -30,6 +30,9 @@ Public Class ThemesTests
                 Dim site As New Site
                 Dim main As Form1 = StartedForm1()
                 main.XylosTabControl1.SelectedTab = main.Themes
+                Settings("Theme") = ""
+                Click(main.btn_copysource)
+                Assert.False(main.Label23.Visible)
                 main.ListBox1.SelectedIndex = 0
                 Click(main.btn_copysource)
                 Assert.Equal(Settings.Theme, Clipboard.GetText())
