@@ -157,7 +157,7 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' The timer is never stopped, so once the update path starts it it hides the form every 500 ms
+    ''' The timer is never stopped, so once the update path starts it, it hides the form every 500 ms
     ''' for the rest of the run. This also undoes the MyBase.Show at the end of Load.
     ''' </summary>
     Private Sub tHide_Tick(sender As Object, e As EventArgs) Handles tHide.Tick
@@ -771,7 +771,7 @@ Public Class Form1
         ' Before the first theme is picked there is no source, and the clipboard takes no empty text.
         If My.Settings.Theme = "" Then Return
         Thread.Sleep(500)
-        My.Computer.Clipboard.SetText(My.Settings.Theme & "")
+        My.Computer.Clipboard.SetText(My.Settings.Theme)
 
         ' Each click shows "Copied" and restarts the 3000 ms countdown. A second click within
         ' three seconds pushes the hide back.
